@@ -247,6 +247,9 @@ Public Class Main
             Loop While RS232.IsOpen
             ' Reached once the port is no longer open, to put the buttons back.
             closeRS232()
+            ' Closing the form inside this loop lets DoEvents take the quit message under Mono, so
+            ' the program would keep running without a window.
+            If Me.IsDisposed Then End
         Catch ex As Exception
             MessageBox.Show(ex.Message, "開啟通訊埠", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
