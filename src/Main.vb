@@ -395,7 +395,7 @@ Public Class Main
             Dim string_hex() As String = Split(cboHex.Text.Trim, " ")
             For i = 0 To UBound(string_hex)
                 ' Values above FF are refused here, so HexSend can put every token into one byte.
-                If Convert.ToInt16(string_hex(i), 16) > 255 Then
+                If Convert.ToUInt16(string_hex(i), 16) > 255 Then
                     MessageBox.Show("HEX 傳送字串中，一個 Byte 不可以大於 FF !!", "HEX 傳送", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Exit Sub
                 End If
@@ -432,7 +432,7 @@ Public Class Main
             RS232.DiscardInBuffer()
             ' These bytes drive the hex view and the (S n) count. For example, "AT" with a CR LF
             ' ending gives 41 54 0d 0a and (S4). Hex digits are lower case, as with "x2".
-            data = System.Text.Encoding.Default.GetBytes(Me.cboASCII.Text.Trim & SendStrEnd)
+            data = RS232.Encoding.GetBytes(Me.cboASCII.Text.Trim & SendStrEnd)
             Dim Shex(data.Length - 1) As String
             For i As Integer = 0 To data.Length - 1
                 Shex(i) = data(i).ToString("x2")

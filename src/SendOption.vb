@@ -13,8 +13,10 @@ Public Class SendOption
             End If
         End If
         ' Runs even while the mode is locked, so the interval can change during sending. Seconds
-        ' become milliseconds: "0.05" gives 50.
-        Main.SendTimer.Interval = CInt(Val(cboSendTime.Text.Trim) * 1000)
+        ' become milliseconds: "0.05" gives 50. An empty or zero box keeps the interval as it is.
+        If CInt(Val(cboSendTime.Text.Trim) * 1000) > 0 Then
+            Main.SendTimer.Interval = CInt(Val(cboSendTime.Text.Trim) * 1000)
+        End If
     End Sub
     Private Sub SendOption_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' A "停止傳送" caption means sending is running, so the mode is locked.

@@ -127,6 +127,13 @@ Public Class JobTests
                 m.SendOptItem.PerformClick()
                 Assert.Equal("連續傳送", m.btnHexSend.Text)
                 Assert.Equal(50, m.SendTimer.Interval)
+                OnDialog = Sub(f)
+                               DirectCast(f, SendOption).cboSendTime.Text = ""
+                               DirectCast(f, SendOption).btnExit.PerformClick()
+                           End Sub
+                m.SendOptItem.PerformClick()
+                Assert.Equal(50, m.SendTimer.Interval)
+                Assert.True(m.Visible)
                 m.cboHex.Text = "55"
                 WhileOpen(Sub()
                               m.btnHexSend.PerformClick()
