@@ -11,12 +11,12 @@ Public Class AsciiOption
         End If
 
         If rdoEnd2.Checked = True Then
-            Main.SendStrEnd = Chr(&HD)
+            Main.SendStrEnd = vbCr
             Main.lblAscOpt.Text = "\r"
         End If
 
         If rdoEnd3.Checked = True Then
-            Main.SendStrEnd = Chr(&HD) & Chr(&HA)
+            Main.SendStrEnd = vbCrLf
             Main.lblAscOpt.Text = "\r\n"
         End If
 
@@ -32,12 +32,12 @@ Public Class AsciiOption
 
         If Main.lblAscOpt.Text = "\r" Then
             rdoEnd2.Checked = True
-            Main.SendStrEnd = Chr(&HD)
+            Main.SendStrEnd = vbCr
         End If
 
         If Main.lblAscOpt.Text = "\r\n" Then
             rdoEnd3.Checked = True
-            Main.SendStrEnd = Chr(&HD) & Chr(&HA)
+            Main.SendStrEnd = vbCrLf
         End If
     End Sub
 
