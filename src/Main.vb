@@ -568,7 +568,7 @@ Public Class Main
 
     End Sub
     Private Sub Sp_Receiving()
-        Dim Lenght As Integer
+        Dim Length As Integer
         Dim RcvString As String = Nothing
         Dim HexStr As String = vbNullString
         Dim Ascii_rcv As String
@@ -598,14 +598,14 @@ Public Class Main
                     ' ASCII decoding turns bytes above 0x7F into '?', so the hex view is the exact
                     ' record of what was received.
                     RcvString &= System.Text.Encoding.ASCII.GetString(Rbuffer)
-                    Lenght += Rbuffer.Length
+                    Length += Rbuffer.Length
                     Application.DoEvents()
                     ' The pauses of about 3 ms between reads give the device time to send the rest
                     ' of a frame, so one reply usually stays on one log line.
                     TimeDelay(1)
                     System.Threading.Thread.Sleep(1)
                     TimeDelay(1)
-                Loop Until RS232.BytesToRead() = 0 Or Lenght > 100
+                Loop Until RS232.BytesToRead() = 0 Or Length > 100
                 ' NUL bytes are shown as spaces so they stay visible in the text view.
                 Ascii_rcv = RcvString.Replace(vbNullChar, " ")
                 ' Only the CR LF pair is turned into the visible text \r\n, and a lone CR or LF
@@ -618,24 +618,24 @@ Public Class Main
                     ' always ends with an empty line. An empty box gives 0, which is shown as 1.
                     ' After one entry Lines.Count is 2, so the next entry is numbered 2.
                     If richRCV16.Lines.Count = 0 Then
-                        Hex_rcv = ("1: " & HexStr.Trim & " [" & DateTime.Now.TimeOfDay.ToString & "] (R" & Lenght & ")" & vbCrLf)
+                        Hex_rcv = ("1: " & HexStr.Trim & " [" & DateTime.Now.TimeOfDay.ToString & "] (R" & Length & ")" & vbCrLf)
                     Else
-                        Hex_rcv = (richRCV16.Lines.Count & ": " & HexStr.Trim & " [" & DateTime.Now.TimeOfDay.ToString & "] (R" & Lenght & ")" & vbCrLf)
+                        Hex_rcv = (richRCV16.Lines.Count & ": " & HexStr.Trim & " [" & DateTime.Now.TimeOfDay.ToString & "] (R" & Length & ")" & vbCrLf)
                     End If
                 End If
                 If DateTimeItem.CheckState <> CheckState.Unchecked Then
                     If richRCV16.Lines.Count = 0 Then
-                        Hex_rcv = ("1: " & HexStr.Trim & " [" & DateTime.Now.ToString & "] (R" & Lenght & ")" & vbCrLf)
+                        Hex_rcv = ("1: " & HexStr.Trim & " [" & DateTime.Now.ToString & "] (R" & Length & ")" & vbCrLf)
                     Else
-                        Hex_rcv = (richRCV16.Lines.Count & ": " & HexStr.Trim & " [" & DateTime.Now.ToString & "] (R" & Lenght & ")" & vbCrLf)
+                        Hex_rcv = (richRCV16.Lines.Count & ": " & HexStr.Trim & " [" & DateTime.Now.ToString & "] (R" & Length & ")" & vbCrLf)
                     End If
                 End If
 
                 If TimeItem.CheckState = CheckState.Unchecked And DateTimeItem.CheckState = CheckState.Unchecked Then
                     If richRCV16.Lines.Count = 0 Then
-                        Hex_rcv = ("1: " & HexStr.Trim & " (R" & Lenght & ")" & vbCrLf)
+                        Hex_rcv = ("1: " & HexStr.Trim & " (R" & Length & ")" & vbCrLf)
                     Else
-                        Hex_rcv = (richRCV16.Lines.Count & ": " & HexStr.Trim & " (R" & Lenght & ")" & vbCrLf)
+                        Hex_rcv = (richRCV16.Lines.Count & ": " & HexStr.Trim & " (R" & Length & ")" & vbCrLf)
                     End If
                 End If
                 If richRCV16.Lines.Count = 0 Then
@@ -648,23 +648,23 @@ Public Class Main
 
                 If TimeItem.CheckState <> CheckState.Unchecked Then
                     If richRCV.Lines.Count = 0 Then
-                        Hex_rcv = ("1: " & Ascii_rcv & " [" & DateTime.Now.TimeOfDay.ToString & "] (R" & Lenght & ")" & vbCrLf)
+                        Hex_rcv = ("1: " & Ascii_rcv & " [" & DateTime.Now.TimeOfDay.ToString & "] (R" & Length & ")" & vbCrLf)
                     Else
-                        Hex_rcv = (richRCV.Lines.Count & ": " & Ascii_rcv & " [" & DateTime.Now.TimeOfDay.ToString & "] (R" & Lenght & ")" & vbCrLf)
+                        Hex_rcv = (richRCV.Lines.Count & ": " & Ascii_rcv & " [" & DateTime.Now.TimeOfDay.ToString & "] (R" & Length & ")" & vbCrLf)
                     End If
                 End If
                 If DateTimeItem.CheckState <> CheckState.Unchecked Then
                     If richRCV.Lines.Count = 0 Then
-                        Hex_rcv = ("1: " & Ascii_rcv & " [" & DateTime.Now.ToString & "] (R" & Lenght & ")" & vbCrLf)
+                        Hex_rcv = ("1: " & Ascii_rcv & " [" & DateTime.Now.ToString & "] (R" & Length & ")" & vbCrLf)
                     Else
-                        Hex_rcv = (richRCV.Lines.Count & ": " & Ascii_rcv & " [" & DateTime.Now.ToString & "] (R" & Lenght & ")" & vbCrLf)
+                        Hex_rcv = (richRCV.Lines.Count & ": " & Ascii_rcv & " [" & DateTime.Now.ToString & "] (R" & Length & ")" & vbCrLf)
                     End If
                 End If
                 If TimeItem.CheckState = CheckState.Unchecked And DateTimeItem.CheckState = CheckState.Unchecked Then
                     If richRCV.Lines.Count = 0 Then
-                        Hex_rcv = ("1: " & Ascii_rcv & " (R" & Lenght & ")" & vbCrLf)
+                        Hex_rcv = ("1: " & Ascii_rcv & " (R" & Length & ")" & vbCrLf)
                     Else
-                        Hex_rcv = (richRCV.Lines.Count & ": " & Ascii_rcv & " (R" & Lenght & ")" & vbCrLf)
+                        Hex_rcv = (richRCV.Lines.Count & ": " & Ascii_rcv & " (R" & Length & ")" & vbCrLf)
                     End If
                 End If
                 If richRCV.Lines.Count = 0 Then
